@@ -35,6 +35,10 @@ Public Class settings
 
     End Sub
 
+    Private Sub Me_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouseOffset = New Point(-e.X, -e.Y) 'Speichern, wo das Fenster gegriffen wurde
+    End Sub
+
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim newLocation As Point = MousePosition 'Speichern der aktuellen Maus Position
