@@ -21,6 +21,13 @@ Public Class settings
         If My.Settings.warnung = "wait" Then
             MetroSwitch2.Status = MetroSwitch.CurrentStatus.On
         End If
+        MetroTextBox1.Text = My.Settings.interval
+        If My.Settings.start = "gadget" Then
+            ComboBox1.Text = "Nur Gadget starten"
+        End If
+        If My.Settings.start = "info" Then
+            ComboBox1.Text = "Nur in die Infoleiste starten"
+        End If
         MetroTextBox2.Text = My.Settings.warnungvalue
         If My.Settings.gadgettopmost = "true" Then
             MetroCheckBox1.Checked = True
@@ -75,10 +82,14 @@ Public Class settings
             My.Settings.warnung = "false"
         End If
         ' The text becomes the Interval in milliseconds, so the default "600000" is 10 minutes.
-        ' Non-numeric text throws here, before the interval, start view and warning threshold are
-        ' stored.
-        main.Timer3.Interval = MetroTextBox1.Text
-        My.Settings.interval = MetroTextBox1.Text
+        ' Text that is no whole number above 0 keeps the stored interval and puts it back in the box.
+        Dim interval As Integer
+        If Integer.TryParse(MetroTextBox1.Text, interval) AndAlso interval > 0 Then
+            main.Timer3.Interval = interval
+            My.Settings.interval = interval
+        Else
+            MetroTextBox1.Text = My.Settings.interval
+        End If
 
         ' Only the exact item texts set a start view. Any other typed text keeps the previous
         ' value.
@@ -92,7 +103,12 @@ Public Class settings
             My.Settings.start = "info"
         End If
 
-        My.Settings.warnungvalue = MetroTextBox2.Text
+        Dim warnungvalue As Integer
+        If Integer.TryParse(MetroTextBox2.Text, warnungvalue) Then
+            My.Settings.warnungvalue = warnungvalue
+        Else
+            MetroTextBox2.Text = My.Settings.warnungvalue
+        End If
     End Sub
 
     Public Shared Sub AddToAutorun()
@@ -103,6 +119,7 @@ Public Class settings
         ' The path is wrapped in quotes so Windows still starts it from a folder with spaces. The
         ' value is named after the product, so clicking again overwrites the same entry.
         reg.SetValue(My.Application.Info.ProductName, """" & System.Reflection.Assembly.GetEntryAssembly.Location & """")
+        reg.Close()
     End Sub
 
     Private Sub MetroButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetroButton2.Click

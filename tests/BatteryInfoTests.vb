@@ -35,12 +35,16 @@ Public Class BatteryInfoTests
         Stored.warnungvalue = 7
         Stored.gadgettopmost = "true"
         Stored.close = "false"
+        Stored.interval = 3000
+        Stored.start = "gadget"
         Using screen As settings = OpenSettings()
             Assert.Equal(MetroSwitch.CurrentStatus.On, screen.MetroSwitch1.Status)
             Assert.Equal(MetroSwitch.CurrentStatus.On, screen.MetroSwitch2.Status)
             Assert.Equal("7", screen.MetroTextBox2.Text)
             Assert.True(screen.MetroCheckBox1.Checked)
             Assert.False(screen.MetroCheckBox2.Checked)
+            Assert.Equal("3000", screen.MetroTextBox1.Text)
+            Assert.Equal("Nur Gadget starten", screen.ComboBox1.Text)
         End Using
     End Sub
 
@@ -73,7 +77,7 @@ Public Class BatteryInfoTests
     End Sub
 
     <Fact>
-    Public Sub NonNumericIntervalThrowsBeforeIntervalStartAndWarningValue()
+    Public Sub InvalidIntervalKeepsStoredIntervalAndStoresTheRest()
         Stored.interval = 600000
         Stored.start = "normal"
         Stored.warnungvalue = 15
@@ -81,11 +85,20 @@ Public Class BatteryInfoTests
             screen.MetroTextBox1.Text = "zehn"
             screen.ComboBox1.Text = "Nur Gadget starten"
             screen.MetroTextBox2.Text = "30"
-            Assert.Throws(Of InvalidCastException)(Sub() screen.MetroButton1.PerformClick())
+            screen.MetroButton1.PerformClick()
+            Assert.Equal(600000, Stored.interval)
+            Assert.Equal("600000", screen.MetroTextBox1.Text)
+            Assert.Equal("gadget", Stored.start)
+            Assert.Equal(30, Stored.warnungvalue)
+
+            ' Zero, and a warning value that is no number, are not stored either.
+            screen.MetroTextBox1.Text = "0"
+            screen.MetroTextBox2.Text = "viel"
+            screen.MetroButton1.PerformClick()
+            Assert.Equal(600000, Stored.interval)
+            Assert.Equal(30, Stored.warnungvalue)
+            Assert.Equal("30", screen.MetroTextBox2.Text)
         End Using
-        Assert.Equal(600000, Stored.interval)
-        Assert.Equal("normal", Stored.start)
-        Assert.Equal(15, Stored.warnungvalue)
     End Sub
 
     <Fact>
